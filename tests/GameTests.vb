@@ -30,9 +30,9 @@ Public Class GameTests
     <Fact>
     Public Sub StartedProgramOpensAndKeepsRunning()
         Dim exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DestroyBlocks10.exe")
-        Using game = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
-            Dim stillRunning = Not game.WaitForExit(3000)
-            If stillRunning Then game.Kill()
+        Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
+            Dim stillRunning = Not program.WaitForExit(3000)
+            If stillRunning Then program.Kill()
             Assert.True(stillRunning)
         End Using
     End Sub
