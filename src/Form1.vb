@@ -51,7 +51,6 @@ Public Class Form1
                 ' stays fully visible.
                 If PlayerBlock.Left > 933 Then PlayerBlock.Left = 933
             Case 3
-                PlayerBlock.Location = New Point(PlayerBlock.Location)
                 If PlayerBlock.Left < 0 Then PlayerBlock.Left = 0
                 If PlayerBlock.Left > 933 Then PlayerBlock.Left = 933
         End Select
