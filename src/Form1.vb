@@ -172,16 +172,15 @@ Public Class Form1
         myDirection = 3
 
     End Sub
-    Public Overloads Function Random(ByVal max As Integer) As Object
+    Public Overloads Function Random(ByVal max As Integer) As Integer
 
         Return Random(0, max)
     End Function
 
     Public Overloads Function Random(ByVal min As Integer,
-  ByVal max As Integer) As Object
+  ByVal max As Integer) As Integer
 
-        ' Next excludes max, so Random(268, 410) yields 268 to 409 and Random(198) yields 0 to
-        ' 197. The result is Object, so callers rely on late-bound conversion to Integer.
+        ' Next excludes max, so Random(268, 410) yields 268 to 409 and Random(198) yields 0 to 197.
         Return p_Random.Next(min, max)
     End Function
 End Class
