@@ -1,7 +1,7 @@
 Public Class Form1
     Public stopWatch As Stopwatch
     Private p_Random As Random
-    Dim scr As Integer = 10
+    Dim score As Integer = 10
     Dim myDirection As Integer = 3
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -20,7 +20,7 @@ Public Class Form1
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
 
         Label1.Text = stopWatch.Elapsed.ToString()
-        Label2.Text = "Score: " & scr
+        Label2.Text = "Score: " & score
 
         ' Collisions are checked before the blocks fall, so this tick's move is tested on the next
         ' tick.
@@ -35,7 +35,7 @@ Public Class Form1
 
         ' Score starts at 10 and a miss costs 10, so one miss with no catches leaves 0 and play
         ' goes on. A second miss ends the game.
-        If scr < 0 Then
+        If score < 0 Then
             Me.stopWatch.Stop()
             Timer1.Enabled = False
             Form2.Show()
@@ -70,61 +70,61 @@ Public Class Form1
                 PictureBox1.Top = Random(-300, -100)
                 PictureBox1.Left = Random(198)
 
-                scr += 5
+                score += 5
             End If
 
             If PlayerBlock.Bounds.IntersectsWith(PictureBox2.Bounds) Then
                 PictureBox2.Top = Random(-300, -100)
                 PictureBox2.Left = Random(268, 410)
 
-                scr += 5
+                score += 5
             End If
 
             If PlayerBlock.Bounds.IntersectsWith(PictureBox3.Bounds) Then
                 PictureBox3.Top = Random(-300, -100)
                 PictureBox3.Left = Random(460, 591)
 
-                scr += 5
+                score += 5
             End If
 
             If PlayerBlock.Bounds.IntersectsWith(PictureBox4.Bounds) Then
                 PictureBox4.Top = Random(-300, -100)
                 PictureBox4.Left = Random(614, 751)
 
-                scr += 5
+                score += 5
             End If
 
             If PlayerBlock.Bounds.IntersectsWith(PictureBox5.Bounds) Then
                 PictureBox5.Top = Random(-300, -100)
                 PictureBox5.Left = Random(817, 936)
 
-                scr += 5
+                score += 5
             End If
 
             ' A 95-pixel block with Top above 497 has its bottom past 592, the client height, so
             ' it counts as missed only once fully off screen.
             If PictureBox1.Top > 497 Then
-                scr = scr - 10
+                score = score - 10
                 PictureBox1.Top = -100
                 PictureBox1.Left = Random(198)
             End If
             If PictureBox2.Top > 497 Then
-                scr = scr - 10
+                score = score - 10
                 PictureBox2.Top = -100
                 PictureBox2.Left = Random(268, 410)
             End If
             If PictureBox3.Top > 497 Then
-                scr = scr - 10
+                score = score - 10
                 PictureBox3.Top = -100
                 PictureBox3.Left = Random(460, 591)
             End If
             If PictureBox4.Top > 497 Then
-                scr = scr - 10
+                score = score - 10
                 PictureBox4.Top = -100
                 PictureBox4.Left = Random(614, 751)
             End If
             If PictureBox5.Top > 497 Then
-                scr = scr - 10
+                score = score - 10
                 PictureBox5.Top = -100
                 PictureBox5.Left = Random(817, 936)
             End If
@@ -156,7 +156,7 @@ Public Class Form1
     Public Sub RestartGame()
 
         Timer1.Enabled = True
-        scr = 10
+        score = 10
         PlayerBlock.Visible = True
         PictureBox1.Visible = True
         PictureBox2.Visible = True

@@ -15,7 +15,7 @@ Public Class GameTests
 
     Private ReadOnly Property Score As Integer
         Get
-            Return GetType(Form1).GetField("scr", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Game)
+            Return GetType(Form1).GetField("score", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Game)
         End Get
     End Property
 
